@@ -21,9 +21,13 @@ Public Class Form1
         i = 0
         ' Restart from the deposit, because d now holds the n-year balance.
         d = Val(預金額.Text)
-        ' Stops only once the balance is strictly above the target; a target below the deposit
-        ' gives 0 years.
+        ' Stops once the balance is strictly above the target; a target below the deposit
+        ' gives 0 years, and a balance that does not grow never passes the target: なし.
         Do Until Val(目標金額.Text) < d
+            If d * (1 + Val(利子.Text) / 100) <= d Then
+                目標達成年.Text = "なし"
+                Exit Sub
+            End If
             d = d * (1 + Val(利子.Text) / 100)  '複利計算
             i = i + 1
         Loop
