@@ -18,6 +18,7 @@ Public Class Form1
             解2のテキストボックス.Text = 解2
         Else
             解1のテキストボックス.Text = "解なし"
+            解2のテキストボックス.Text = ""
         End If
 
     End Sub
