@@ -26,6 +26,8 @@ Public Class Form1
                 136, _
                 45 + x * 40)
         Next
+        g.Dispose()
+        loc.Dispose()
 
     End Sub
 
