@@ -11,7 +11,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim i As Integer
         Dim j As Integer
-        Dim key As Integer
+        Dim goukei As Integer
         ' Students are grid columns 1 to 5 and subjects are rows 0 to 2; cell text that does not
         ' start with a number reads as 0.
         For i = 1 To 生徒数
@@ -22,15 +22,15 @@ Public Class Form1
         ' Totals come from 成績, so every mark must be copied in first. Subject totals go in column
         ' 6 and averages in column 7: 国語 gives 30+50+70+20+40 = 210 and 42.0.
         For i = 1 To 科目数
-            key = 科目の合計点(i)
-            成績表.Item(6, i - 1).Value = key
-            成績表.Item(7, i - 1).Value = Format(key / 生徒数, "0.0")
+            goukei = 科目の合計点(i)
+            成績表.Item(6, i - 1).Value = goukei
+            成績表.Item(7, i - 1).Value = Format(goukei / 生徒数, "0.0")
         Next
         ' Student totals fill row 3 and averages row 4: student 1 gives 30+10+40 = 80 and 26.7.
         For i = 1 To 生徒数
-            key = 生徒の合計点(i)
-            成績表.Item(i, 科目数).Value = key
-            成績表.Item(i, 科目数 + 1).Value = Format(key / 科目数, "0.0")
+            goukei = 生徒の合計点(i)
+            成績表.Item(i, 科目数).Value = goukei
+            成績表.Item(i, 科目数 + 1).Value = Format(goukei / 科目数, "0.0")
         Next
     End Sub
 
