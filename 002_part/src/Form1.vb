@@ -30,7 +30,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i, j As Integer
         '成績表の表示
-        成績表.RowCount = 3　'行数の設定
+        成績表.RowCount = 科目数　'行数の設定
         成績表.Columns(0).Width = 100 '列幅の設定
         For i = 1 To 生徒数
             成績表.Columns(i).Width = 80
@@ -39,7 +39,7 @@ Public Class Form1
         成績表.Columns(生徒数 + 2).Width = 120
         '成績表全体の幅と高さを設定
         成績表.Width = 744
-        成績表.Height = 成績表.ColumnHeadersHeight + 成績表.Rows(0).Height * 3 + 2
+        成績表.Height = 成績表.ColumnHeadersHeight + 成績表.Rows(0).Height * 科目数 + 2
         '成績表の初期値
         成績表(0, 0).Value = "国語"
         成績表(1, 0).Value = "30"
