@@ -50,7 +50,7 @@ Public Class Form1
             成績表.Item(6, i - 1).Value = goukei
 
             ' 平均点表示
-            成績表.Item(7, i - 1).Value = Format(goukei / 5, "0.0")
+            成績表.Item(7, i - 1).Value = Format(goukei / 生徒数, "0.0")
         Next i
 
         '=================
@@ -65,10 +65,10 @@ Public Class Form1
             成績表.Item(i, 3).Value = goukei
 
             ' 平均点
-            成績表.Item(i, 4).Value = Format(goukei / 3, "0.0")
+            成績表.Item(i, 4).Value = Format(goukei / 科目数, "0.0")
 
             ' 評価
-            成績表.Item(i, 5).Value = 成績評価(goukei / 3)
+            成績表.Item(i, 5).Value = 成績評価(goukei / 科目数)
         Next i
     End Sub
 
@@ -88,7 +88,7 @@ Public Class Form1
         成績表.Columns(0).Width = 100
         ' Columns 1 to 5 are the pupil columns. 100 + 5 × 80 + 2 × 120 = 740, just under the grid
         ' width of 744 set below.
-        For i = 1 To 5
+        For i = 1 To 生徒数
             成績表.Columns(i).Width = 80
         Next i
 
