@@ -84,15 +84,15 @@ Public Class Form1
         Dim savefile As New SaveFileDialog
         Dim i, j As Integer
         If savefile.ShowDialog() = DialogResult.OK Then
-            Dim stdr As New System.IO.StreamWriter(savefile.FileName)
+            Dim stdw As New System.IO.StreamWriter(savefile.FileName)
             ' This writes in the same order Button2_Click reads, so a saved file loads back into
             ' the same cells.
             For i = 1 To 生徒数 + 2
                 For j = 1 To 科目数
-                    stdr.WriteLine(成績表(i, j - 1).Value)
+                    stdw.WriteLine(成績表(i, j - 1).Value)
                 Next
             Next
-            stdr.Close()
+            stdw.Close()
         End If
     End Sub
 End Class
