@@ -2,7 +2,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
-        Dim loc As New System.Drawing.SolidBrush(Color.Black)
+        Dim brush As New System.Drawing.SolidBrush(Color.Black)
         Dim g As Graphics
 
         g = Me.CreateGraphics
@@ -13,7 +13,7 @@ Public Class Form1
             ' Each 0.5 step moves 20 pixels down, so rows run from 45 to 285.
             g.DrawString(Format(x, "0.0"), _
                          Me.Font, _
-                         loc, _
+                         brush, _
                          12, _
                          45 + x * 40)
 
@@ -22,12 +22,12 @@ Public Class Form1
                   Val(a.Text) * x * x * x _
                 - x * x + x - 1, "0.000"), _
                 Me.Font, _
-                loc, _
+                brush, _
                 136, _
                 45 + x * 40)
         Next
         g.Dispose()
-        loc.Dispose()
+        brush.Dispose()
 
     End Sub
 
