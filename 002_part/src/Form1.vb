@@ -28,7 +28,7 @@ Public Class Form1
         Next
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i, j As Integer
+        Dim i As Integer
         '成績表の表示
         成績表.RowCount = 科目数　'行数の設定
         成績表.Columns(0).Width = 100 '列幅の設定
